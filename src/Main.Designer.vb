@@ -254,7 +254,7 @@ Partial Class Main
         Ender.Text = "Ender"
         Ender_Eyes.Name = "63"
         Ender_Eyes.Text = "Ender_Eyes"
-        EnderDragon.Name = "Node10"
+        EnderDragon.Name = "108"
         EnderDragon.Text = "Ender Dragon"
         Steve.Name = "2"
         Steve.Text = "Steve"

@@ -23,7 +23,7 @@ Public Class NewProj
         If Not IsWithin(Application.StartupPath & "\Projects", Application.StartupPath & "\Projects\" & Name) Then
             Throw New ArgumentException("The project name is not valid.", "Name")
         End If
-        ZipToUnpack = Application.StartupPath & "\Core\BasicTXTpack.zip"
+        ZipToUnpack = Application.StartupPath & "\core\BasicTXTpack.zip"
 
         Try
             If IO.Directory.Exists(zipdir) Then
@@ -117,7 +117,7 @@ Public Class NewProj
 
         ' terrain.png must be at the project root. The divisor is 4096 / width, e.g. 1024 gives 4;
         ' other widths write no size file.
-        Using img As Image = Image.FromFile(Application.StartupPath & "\Projects\" & ProjName & "\terrain.png")
+        Using img As Image = Image.FromFile(Path.GetFullPath(Application.StartupPath & "\Projects\" & ProjName & "\terrain.png"))
             Select Case img.Width
                 Case 256
                     System.IO.File.WriteAllText(Application.StartupPath & "\Projects\" & ProjName & "\TexturePackSize.txt", 16)
@@ -144,14 +144,14 @@ Public Class NewProj
         Dim CompList() As String = System.IO.File.ReadAllLines(Application.StartupPath & "\core\txtcomplist.txt")
         For Each line As String In CompList
             ImageLocation = Dir & "\" & line & ".png"
-            resizedImage = resizeImage(Image.FromFile(zipdir & "\" & line & ".png"), Size)
+            resizedImage = resizeImage(Image.FromFile(Path.GetFullPath(zipdir & "\" & line & ".png")), Size)
             CreatingNew.Label2.Text = ImageLocation
             ' Value is an Integer, so the sum is rounded: 10 + 1.4 becomes 11.
             CreatingNew.ProgressBar1.Value += 1.4
             CreatingNew.Refresh()
             ' A failed save skips that file and the loop continues.
             Try
-                resizedImage.Save(ImageLocation, System.Drawing.Imaging.ImageFormat.Png)
+                resizedImage.Save(Path.GetFullPath(ImageLocation), System.Drawing.Imaging.ImageFormat.Png)
                 resizedImage.Dispose()
             Catch ex As Exception
             End Try

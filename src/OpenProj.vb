@@ -10,7 +10,7 @@ Public Class OpenProj
         fullPath2.AddRange(IO.Directory.GetDirectories(Application.StartupPath & "\Projects\"))
         Dim Remove As Integer = dir.Length
         For Each fullPath In fullPath2
-            ListBox1.Items.Add(fullPath.Substring(Remove))
+            ListBox1.Items.Add(IO.Path.GetFileName(fullPath))
         Next
     End Sub
 

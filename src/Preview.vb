@@ -17,4 +17,34 @@ Public Class Preview
         Return Result
     End Function
 
+    ''' <summary>
+    ''' Draws image number (line number of core\txtcomplist.txt) of the loaded project on Panel1 at
+    ''' the offset x, y, its size times the zoom factor. zoom True takes the factor from ZoomBox
+    ''' when it holds an integer.
+    ''' </summary>
+    Sub b(ByVal number As Integer, ByVal zoom As Boolean, ByVal x As Integer, ByVal y As Integer)
+        Dim Names() As String = IO.File.ReadAllLines(Application.StartupPath & "\core\txtcomplist.txt")
+        CurrentlyPreviewing = IO.Path.GetFullPath(LoadedProj & "\" & Names(number) & ".png")
+        LastEdit = IO.File.GetLastWriteTime(CurrentlyPreviewing).ToString
+        Dim Factor As Integer
+        If zoom AndAlso Integer.TryParse(Main.ZoomBox.Text, Factor) Then
+            PreviewNumber = Factor
+        End If
+        PreviewX = x
+        PreviewY = y
+        ' Read through memory so the file stays free for the editor to save.
+        myBitmap = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(CurrentlyPreviewing)))
+        Width = myBitmap.Width * PreviewNumber
+        Height = myBitmap.Height * PreviewNumber
+        mySource = New Rectangle(x, y, Width, Height)
+        Main.Panel1.Refresh()
+        myGraphics = Main.Panel1.CreateGraphics()
+        myGraphics.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
+        myGraphics.DrawImage(myBitmap, mySource)
+        myGraphics.Dispose()
+        IsPreviewed = True
+        Main.ZoomBox.Enabled = True
+        Main.PictureBox6.Visible = True
+    End Sub
+
 End Class
