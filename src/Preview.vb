@@ -25,6 +25,11 @@ Public Class Preview
     Sub b(ByVal number As Integer, ByVal zoom As Boolean, ByVal x As Integer, ByVal y As Integer)
         Dim Names() As String = IO.File.ReadAllLines(Application.StartupPath & "\core\txtcomplist.txt")
         CurrentlyPreviewing = IO.Path.GetFullPath(LoadedProj & "\" & Names(number) & ".png")
+        ' A project may lack the image (an imported pack) or lose it (deleted): show nothing.
+        If Not IO.File.Exists(CurrentlyPreviewing) Then
+            ResetPreview()
+            Return
+        End If
         LastEdit = IO.File.GetLastWriteTime(CurrentlyPreviewing).ToString
         Dim Factor As Integer
         If zoom AndAlso Integer.TryParse(Main.ZoomBox.Text, Factor) Then
