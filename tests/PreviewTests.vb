@@ -16,6 +16,15 @@ Public Class PreviewTests
     End Sub
 
     <Fact>
+    Public Sub ImageTheProjectLacksShowsNothing()
+        Dim Dir As String = ProjectTests.CreateSixteen("Lacking")
+        Call New Preview().b(0, False, 0, 0)
+        File.Delete(Path.Combine(Dir, "mob", "char.png"))
+        Call New Preview().b(2, False, 0, 0)
+        Assert.False(Loaded.IsPreviewed)
+    End Sub
+
+    <Fact>
     Public Sub ZoomIsTakenOnlyWhenAskedAndOffsetsAreKept()
         ProjectTests.CreateSixteen("Zoomed")
         Main().ZoomBox.Text = "3"
