@@ -8,7 +8,6 @@ Public Class OpenProj
         Dim fullPath As String                               'so I wouldn't need to change all the others variables
         Dim fullPath2 As ArrayList = New ArrayList
         fullPath2.AddRange(IO.Directory.GetDirectories(Application.StartupPath & "\Projects\"))
-        Dim Remove As Integer = dir.Length
         For Each fullPath In fullPath2
             ListBox1.Items.Add(IO.Path.GetFileName(fullPath))
         Next

@@ -1,5 +1,5 @@
 Public Class PreviewTests
-    Private Shared Function Main() As Global.TextureCompiler.Main
+    Friend Shared Function Main() As Global.TextureCompiler.Main
         Return Global.TextureCompiler.My.MyProject.Forms.Main
     End Function
 

@@ -28,7 +28,7 @@ Public Class ProjectTests
         Assert.Equal("16", File.ReadAllText(Path.Combine(Dir, "TexturePackSize.txt")))
         Assert.True(Loaded.IsLoaded)
         Assert.Equal("Sixteen", Loaded.LoadedProjName)
-        Assert.Equal("Currently Loaded Project: Sixteen", Global.TextureCompiler.My.MyProject.Forms.Main.Text)
+        Assert.Equal("Currently Loaded Project: Sixteen", PreviewTests.Main().Text)
     End Sub
 
     <Fact>
