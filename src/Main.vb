@@ -82,7 +82,13 @@ Public Class Main
         If (System.IO.Directory.Exists(Application.StartupPath & "\core\") = False) Then
             System.IO.Directory.CreateDirectory(Application.StartupPath & "\core\")
         End If
-        Me.CreateGraphics().DrawRectangle(Pens.Black, 232, 41, 634, 497)
+        g.Dispose()
+        MyBitmap.Dispose()
+    End Sub
+
+    Private Sub Main_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
+        ' Drawn at each paint, as a drawing made once at load is painted over.
+        e.Graphics.DrawRectangle(Pens.Black, 232, 41, 634, 497)
     End Sub
     Dim PrevX As Integer
     Dim PrevY As Integer
@@ -189,7 +195,7 @@ Public Class Main
                 If CDbl(ToPreview.SelectedNode.Name) < 100 Then
                     os.b(Int(ToPreview.SelectedNode.Name), True, 0, 0)
                 End If
-            Catch ex As Exception
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
                 MessageBox.Show("You must enter a number")
             End Try
             ' Marks the Enter key as handled so the TextBox does not process it further.

@@ -149,11 +149,11 @@ Public Class NewProj
             ' Value is an Integer, so the sum is rounded: 10 + 1.4 becomes 11.
             CreatingNew.ProgressBar1.Value += 1.4
             CreatingNew.Refresh()
-            ' A failed save skips that file and the loop continues.
+            ' A failed save stops the creation with its error.
             Try
                 resizedImage.Save(Path.GetFullPath(ImageLocation), System.Drawing.Imaging.ImageFormat.Png)
+            Finally
                 resizedImage.Dispose()
-            Catch ex As Exception
             End Try
         Next
 
@@ -165,10 +165,11 @@ Public Class NewProj
 
     Private Function IsWithin(ByVal baseDir As String, ByVal target As String) As Boolean
         ' GetFullPath resolves ".." first. Appending the separator stops "Projects2" from matching
-        ' "Projects". Case is ignored, as in Windows paths.
+        ' "Projects", and baseDir itself from passing, so an empty name can't make Projects the
+        ' project. Case is ignored, as in Windows paths.
         Dim root As String = Path.GetFullPath(baseDir).TrimEnd(Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar)
         Dim full As String = Path.GetFullPath(target).TrimEnd(Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar)
-        Return full.Equals(root, StringComparison.OrdinalIgnoreCase) OrElse full.StartsWith(root & Path.DirectorySeparatorChar, StringComparison.OrdinalIgnoreCase)
+        Return full.StartsWith(root & Path.DirectorySeparatorChar, StringComparison.OrdinalIgnoreCase)
     End Function
 
     Private Function resizeImage(ByVal imgToResize As Image, ByVal size As Integer) As Image

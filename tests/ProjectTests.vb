@@ -36,6 +36,13 @@ Public Class ProjectTests
         Dim Outside As String = Path.Combine(Application.StartupPath, "Escaped")
         Assert.Throws(Of ArgumentException)(Function() New NewProj().CreateNew("..\Escaped", 16))
         Assert.False(Directory.Exists(Outside))
+        ' An empty name is Projects itself. Should it pass, the overwrite question is closed unanswered.
+        Dim Kept As String = Directory.CreateDirectory(Path.Combine(Projects, "Kept")).FullName
+        Using Answer As New Timer With {.Interval = 500, .Enabled = True}
+            AddHandler Answer.Tick, Sub() Application.OpenForms(Application.OpenForms.Count - 1).Close()
+            Assert.Throws(Of ArgumentException)(Function() New NewProj().CreateNew("", 16))
+        End Using
+        Assert.True(Directory.Exists(Kept))
     End Sub
 
     <Fact>
