@@ -47,6 +47,7 @@ Public Class Preview
         myGraphics.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
         myGraphics.DrawImage(myBitmap, mySource)
         myGraphics.Dispose()
+        myBitmap.Dispose()
         IsPreviewed = True
         Main.ZoomBox.Enabled = True
         Main.PictureBox6.Visible = True
