@@ -10,17 +10,17 @@ Public Class CreatingNew
             ' passes 4). With nothing selected, no case matches and nothing happens.
             Select Case TextureSize.SelectedItem
                 Case "16x16"
-                    Project.CreateNEW(Result, 16)
+                    Project.CreateNew(Result, 16)
                 Case "32x32"
-                    Project.CreateNEW(Result, 8)
+                    Project.CreateNew(Result, 8)
                 Case "64x64"
-                    Project.CreateNEW(Result, 4)
+                    Project.CreateNew(Result, 4)
                 Case "128x128"
-                    Project.CreateNEW(Result, 2)
+                    Project.CreateNew(Result, 2)
                 Case "256x256"
-                    Project.CreateNEW(Result, 1)
+                    Project.CreateNew(Result, 1)
                 Case "512x512"
-                    Project.CreateNEW(Result, 2)
+                    Project.CreateNew(Result, 2)
             End Select
         Else
             MessageBox.Show("Please enter a project name.")

@@ -31,7 +31,7 @@ Public Class Main
         If CDbl(ToPreview.SelectedNode.Name) < 100 Then
             ' The zoom, resize and scroll paths pass True. A new selection, refresh or file change
             ' passes False. Only the drag passes offsets other than 0, 0.
-            prev.b(Int(ToPreview.SelectedNode.Name), True, 0, 0)
+            prev.ShowImage(Int(ToPreview.SelectedNode.Name), True, 0, 0)
         End If
     End Sub
 
@@ -39,7 +39,7 @@ Public Class Main
         Dim prev As New Preview
         ' Image nodes are named below 100. Category nodes use 100 or more and open no preview.
         If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-            prev.b(Int(ToPreview.SelectedNode.Name), False, 0, 0)
+            prev.ShowImage(Int(ToPreview.SelectedNode.Name), False, 0, 0)
         End If
     End Sub
 
@@ -69,7 +69,7 @@ Public Class Main
         If IsPreviewed = True Then
             Dim os As New Preview
             If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-                os.b(Int(ToPreview.SelectedNode.Name), True, 0, 0)
+                os.ShowImage(Int(ToPreview.SelectedNode.Name), True, 0, 0)
             End If
         End If
     End Sub
@@ -177,7 +177,7 @@ Public Class Main
         If IsPreviewed = True Then
             Dim os As New Preview
             If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-                os.b(Int(ToPreview.SelectedNode.Name), False, 0, 0)
+                os.ShowImage(Int(ToPreview.SelectedNode.Name), False, 0, 0)
             End If
         End If
     End Sub
@@ -193,7 +193,7 @@ Public Class Main
                 Int32.Parse(ZoomBox.Text)
                 Dim os As New Preview
                 If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-                    os.b(Int(ToPreview.SelectedNode.Name), True, 0, 0)
+                    os.ShowImage(Int(ToPreview.SelectedNode.Name), True, 0, 0)
                 End If
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
                 MessageBox.Show("You must enter a number")
@@ -238,7 +238,7 @@ Public Class Main
                 Acroll2 = (MousePosition.Y - Me.Location.Y) - Panel1.Location.Y - Y + PrevY
                 Dim os As New Preview
                 If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-                    os.b(Int(ToPreview.SelectedNode.Name), False, Acroll1, Acroll2)
+                    os.ShowImage(Int(ToPreview.SelectedNode.Name), False, Acroll1, Acroll2)
                 End If
             End If
         End If
@@ -263,7 +263,7 @@ Public Class Main
             If Not LastEdit = System.IO.File.GetLastWriteTime(CurrentlyPreviewing).ToString AndAlso IsPreviewed Then
                 Dim os As New Preview
                 If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-                    os.b(Int(ToPreview.SelectedNode.Name), False, 0, 0)
+                    os.ShowImage(Int(ToPreview.SelectedNode.Name), False, 0, 0)
                 End If
             End If
         End If

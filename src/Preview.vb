@@ -22,7 +22,7 @@ Public Class Preview
     ''' the offset x, y, its size times the zoom factor. zoom True takes the factor from ZoomBox
     ''' when it holds an integer.
     ''' </summary>
-    Sub b(ByVal number As Integer, ByVal zoom As Boolean, ByVal x As Integer, ByVal y As Integer)
+    Sub ShowImage(ByVal number As Integer, ByVal zoom As Boolean, ByVal x As Integer, ByVal y As Integer)
         Dim Names() As String = IO.File.ReadAllLines(Application.StartupPath & "\core\txtcomplist.txt")
         CurrentlyPreviewing = IO.Path.GetFullPath(LoadedProj & "\" & Names(number) & ".png")
         ' A project may lack the image (an imported pack) or lose it (deleted): show nothing.

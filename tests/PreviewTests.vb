@@ -7,20 +7,20 @@ Public Class PreviewTests
     Public Sub TerrainNodeShowsTheProjectsTerrain()
         Dim Dir As String = ProjectTests.CreateSixteen("Previewed")
         Dim Terrain As String = Path.GetFullPath(Path.Combine(Dir, "terrain.png"))
-        Call New Preview().b(0, False, 0, 0)
+        Call New Preview().ShowImage(0, False, 0, 0)
         Assert.Equal(Terrain, Loaded.CurrentlyPreviewing)
         Assert.True(Loaded.IsPreviewed)
         Assert.Equal(File.GetLastWriteTime(Terrain).ToString, Loaded.LastEdit)
-        Call New Preview().b(2, False, 0, 0)
+        Call New Preview().ShowImage(2, False, 0, 0)
         Assert.Equal(Path.GetFullPath(Path.Combine(Dir, "mob", "char.png")), Loaded.CurrentlyPreviewing)
     End Sub
 
     <Fact>
     Public Sub ImageTheProjectLacksShowsNothing()
         Dim Dir As String = ProjectTests.CreateSixteen("Lacking")
-        Call New Preview().b(0, False, 0, 0)
+        Call New Preview().ShowImage(0, False, 0, 0)
         File.Delete(Path.Combine(Dir, "mob", "char.png"))
-        Call New Preview().b(2, False, 0, 0)
+        Call New Preview().ShowImage(2, False, 0, 0)
         Assert.False(Loaded.IsPreviewed)
     End Sub
 
@@ -28,10 +28,10 @@ Public Class PreviewTests
     Public Sub ZoomIsTakenOnlyWhenAskedAndOffsetsAreKept()
         ProjectTests.CreateSixteen("Zoomed")
         Main().ZoomBox.Text = "3"
-        Call New Preview().b(0, True, 0, 0)
+        Call New Preview().ShowImage(0, True, 0, 0)
         Assert.Equal(3, Loaded.PreviewNumber)
         Main().ZoomBox.Text = "5"
-        Call New Preview().b(0, False, 7, 9)
+        Call New Preview().ShowImage(0, False, 7, 9)
         Assert.Equal(3, Loaded.PreviewNumber)
         Assert.Equal(7, Loaded.PreviewX)
         Assert.Equal(9, Loaded.PreviewY)
