@@ -2,39 +2,39 @@ Imports Ionic.Zip
 
 Public Class ExportProj
     ''' <summary>
-    ''' Returns a message for the user, not a file name; any failure comes back through it rather
+    ''' Returns a message for the user; any failure comes back through it rather
     ''' than being thrown.
     ''' </summary>
     Public Function Export(ByVal Location As String, ByVal Name As String) As String
-        Dim ZipName As String
+        Dim Message As String
         Try
-            Dim ProjName As String = Loaded.LoadedProj
+            Dim ProjDir As String = Loaded.LoadedProj
             Using zip As ZipFile = New ZipFile()
                 ' The second argument names the folder inside the zip, so each folder sits at the
                 ' archive root.
-                zip.AddDirectory(ProjName + "\achievement", "achievement")
-                zip.AddDirectory(ProjName + "\armor", "armor")
-                zip.AddDirectory(ProjName + "\mob", "mob")
-                zip.AddDirectory(ProjName + "\art", "art")
-                zip.AddDirectory(ProjName + "\environment", "environment")
-                zip.AddDirectory(ProjName + "\gui", "gui")
-                zip.AddDirectory(ProjName + "\item", "item")
-                zip.AddDirectory(ProjName + "\misc", "misc")
-                zip.AddDirectory(ProjName + "\terrain", "terrain")
+                zip.AddDirectory(ProjDir + "\achievement", "achievement")
+                zip.AddDirectory(ProjDir + "\armor", "armor")
+                zip.AddDirectory(ProjDir + "\mob", "mob")
+                zip.AddDirectory(ProjDir + "\art", "art")
+                zip.AddDirectory(ProjDir + "\environment", "environment")
+                zip.AddDirectory(ProjDir + "\gui", "gui")
+                zip.AddDirectory(ProjDir + "\item", "item")
+                zip.AddDirectory(ProjDir + "\misc", "misc")
+                zip.AddDirectory(ProjDir + "\terrain", "terrain")
                 ' An empty archive path puts the file at the zip root.
-                zip.AddFile(ProjName + "\pack.png", "")
-                zip.AddFile(ProjName + "\pack.txt", "")
-                zip.AddFile(ProjName + "\terrain.png", "")
+                zip.AddFile(ProjDir + "\pack.png", "")
+                zip.AddFile(ProjDir + "\pack.txt", "")
+                zip.AddFile(ProjDir + "\terrain.png", "")
                 zip.Save(Location + "\" + Name + ".zip")
 
             End Using
-            ZipName = "Your Texture Pack has been exported successfully!"
+            Message = "Your Texture Pack has been exported successfully!"
         Catch ex As Exception
             ' A missing folder or file throws before Save is reached; the exception's details are
             ' dropped.
-            ZipName = "Oh no! Something has gone terribly wrong!"
+            Message = "Oh no! Something has gone terribly wrong!"
         End Try
-        Return ZipName
+        Return Message
 
 
     End Function

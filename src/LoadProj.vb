@@ -3,18 +3,18 @@ Public Class LoadProj
     ''' The name is appended unchecked, so an empty name points at the Projects folder itself.
     ''' Shared state and the Main form are updated before the preview resets.
     ''' </summary>
-    Public Function CurrentProj(LoadProj As String, Size As Integer) As String
+    Public Function CurrentProj(ProjName As String, Size As Integer) As String
         Dim Loadedproject As String
-        Loadedproject = Application.StartupPath + "\Projects\" + LoadProj
+        Loadedproject = Application.StartupPath + "\Projects\" + ProjName
         Main.ToPreview.Enabled = True
         IsLoaded = True
         LoadedProj = Loadedproject
-        LoadedProjName = LoadProj
+        LoadedProjName = ProjName
         LoadedSize = Size
-        Main.Text = "Currently Loaded Project: " + LoadProj
+        Main.Text = "Currently Loaded Project: " + ProjName
         Main.PictureBox3.Cursor = Cursors.Hand
-        Dim Pr As New Preview
-        Pr.ResetPreview()
+        Dim prev As New Preview
+        prev.ResetPreview()
         Return Loadedproject
     End Function
 End Class

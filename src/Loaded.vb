@@ -1,5 +1,5 @@
 ''' <summary>
-''' State shared by all forms. PreviewNumber starts at 1; the rest stay False, Nothing or 0 until a
+''' State shared by all forms. ZoomFactor starts at 1; the rest stay False, Nothing or 0 until a
 ''' project loads.
 ''' </summary>
 Module Loaded
@@ -7,7 +7,7 @@ Module Loaded
     Public LoadedProj As String
     Public LoadedProjName As String
     Public CurrentlyPreviewing As String
-    Public PreviewNumber As Integer = 1
+    Public ZoomFactor As Integer = 1
     Public LoadedSize As Integer
     Public IsPreviewed As Boolean
     Public Temporarynumber As Integer

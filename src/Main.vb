@@ -67,9 +67,9 @@ Public Class Main
 
     Private Sub Main_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         If IsPreviewed = True Then
-            Dim os As New Preview
+            Dim prev As New Preview
             If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-                os.ShowImage(Int(ToPreview.SelectedNode.Name), True, 0, 0)
+                prev.ShowImage(Int(ToPreview.SelectedNode.Name), True, 0, 0)
             End If
         End If
     End Sub
@@ -175,14 +175,14 @@ Public Class Main
 
     Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
         If IsPreviewed = True Then
-            Dim os As New Preview
+            Dim prev As New Preview
             If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-                os.ShowImage(Int(ToPreview.SelectedNode.Name), False, 0, 0)
+                prev.ShowImage(Int(ToPreview.SelectedNode.Name), False, 0, 0)
             End If
         End If
     End Sub
 
-    Private Sub TextBox1_Click(sender As Object, e As EventArgs) Handles ZoomBox.Click
+    Private Sub ZoomBox_Click(sender As Object, e As EventArgs) Handles ZoomBox.Click
         ' Clears the "Zoom" prompt text before typing.
         ZoomBox.Text = ""
     End Sub
@@ -191,9 +191,9 @@ Public Class Main
             Try
                 ' Parse only checks that the text is an integer. Its value is not kept.
                 Int32.Parse(ZoomBox.Text)
-                Dim os As New Preview
+                Dim prev As New Preview
                 If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-                    os.ShowImage(Int(ToPreview.SelectedNode.Name), True, 0, 0)
+                    prev.ShowImage(Int(ToPreview.SelectedNode.Name), True, 0, 0)
                 End If
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
                 MessageBox.Show("You must enter a number")
@@ -208,7 +208,7 @@ Public Class Main
     ''' Polled every 5 ms because the drag handlers need the left button state outside a mouse
     ''' event. A nonzero result means the button is down or was pressed since the last poll.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles MouseClicky.Tick
+    Private Sub MouseClicky_Tick(sender As Object, e As EventArgs) Handles MouseClicky.Tick
         Lmouse = (GetAsyncKeyState(ChrW(Keys.LButton)) <> 0)
     End Sub
 
@@ -228,17 +228,17 @@ Public Class Main
 
 
     Private Sub Panel1_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel1.MouseUp
-        Dim Acroll1 As Integer
-        Dim Acroll2 As Integer
+        Dim OffsetX As Integer
+        Dim OffsetY As Integer
         If Lmouse = True Then
             If IsPreviewed Then
                 ' New offset = pointer travel plus the old offset. Pressed at 100, released at
                 ' 130, with PreviewX 20, this gives 50.
-                Acroll1 = (MousePosition.X - Me.Location.X) - Panel1.Location.X - X + PrevX
-                Acroll2 = (MousePosition.Y - Me.Location.Y) - Panel1.Location.Y - Y + PrevY
-                Dim os As New Preview
+                OffsetX = (MousePosition.X - Me.Location.X) - Panel1.Location.X - X + PrevX
+                OffsetY = (MousePosition.Y - Me.Location.Y) - Panel1.Location.Y - Y + PrevY
+                Dim prev As New Preview
                 If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-                    os.ShowImage(Int(ToPreview.SelectedNode.Name), False, Acroll1, Acroll2)
+                    prev.ShowImage(Int(ToPreview.SelectedNode.Name), False, OffsetX, OffsetY)
                 End If
             End If
         End If
@@ -261,9 +261,9 @@ Public Class Main
             ' The comparison uses the write time as text, which is accurate to the second. A
             ' second save within the same second as the first is not seen.
             If Not LastEdit = System.IO.File.GetLastWriteTime(CurrentlyPreviewing).ToString AndAlso IsPreviewed Then
-                Dim os As New Preview
+                Dim prev As New Preview
                 If CDbl(ToPreview.SelectedNode.Name) < 100 Then
-                    os.ShowImage(Int(ToPreview.SelectedNode.Name), False, 0, 0)
+                    prev.ShowImage(Int(ToPreview.SelectedNode.Name), False, 0, 0)
                 End If
             End If
         End If

@@ -49,8 +49,8 @@ Public Class NewProj
                     e.Extract(zipdir, ExtractExistingFileAction.OverwriteSilently)
                 Next
             End Using
-            Dim NewProj As New LoadProj
-            NewProj.CurrentProj(Name, Size)
+            Dim Loader As New LoadProj
+            Loader.CurrentProj(Name, Size)
             CreateNew = True
         ElseIf MessageBox.Show("This project name already exists! Would you like to overwrite it?", "", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
 
@@ -65,8 +65,8 @@ Public Class NewProj
                     e.Extract(zipdir, ExtractExistingFileAction.OverwriteSilently)
                 Next
             End Using
-            Dim NewProj As New LoadProj
-            NewProj.CurrentProj(Name, Size)
+            Dim Loader As New LoadProj
+            Loader.CurrentProj(Name, Size)
             CreateNew = True
         Else
             CreateNew = False

@@ -13,7 +13,7 @@ Public Class OpenProj
         Next
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Open.Click
+    Private Sub Open_Click(sender As Object, e As EventArgs) Handles Open.Click
         ' With no selection, Nothing compares equal to "", so the prompt is shown.
         If (ListBox1.SelectedItem = "") = False Then
             Dim NewProjOpen As New LoadProj
@@ -24,7 +24,7 @@ Public Class OpenProj
             MessageBox.Show("Please Select a Project")
         End If
     End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Import.Click
+    Private Sub Import_Click(sender As Object, e As EventArgs) Handles Import.Click
         Dim topImport As Boolean
         Dim NameofProj As String
         Dim importProj As New NewProj
@@ -39,7 +39,7 @@ Public Class OpenProj
         End If
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Delete.Click
+    Private Sub Delete_Click(sender As Object, e As EventArgs) Handles Delete.Click
         If ListBox1.SelectedItem Is Nothing Then
             MessageBox.Show("Please Select a Project")
             Return

@@ -33,14 +33,14 @@ Public Class Preview
         LastEdit = IO.File.GetLastWriteTime(CurrentlyPreviewing).ToString
         Dim Factor As Integer
         If zoom AndAlso Integer.TryParse(Main.ZoomBox.Text, Factor) Then
-            PreviewNumber = Factor
+            ZoomFactor = Factor
         End If
         PreviewX = x
         PreviewY = y
         ' Read through memory so the file stays free for the editor to save.
         myBitmap = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(CurrentlyPreviewing)))
-        Width = myBitmap.Width * PreviewNumber
-        Height = myBitmap.Height * PreviewNumber
+        Width = myBitmap.Width * ZoomFactor
+        Height = myBitmap.Height * ZoomFactor
         mySource = New Rectangle(x, y, Width, Height)
         Main.Panel1.Refresh()
         myGraphics = Main.Panel1.CreateGraphics()

@@ -29,10 +29,10 @@ Public Class PreviewTests
         ProjectTests.CreateSixteen("Zoomed")
         Main().ZoomBox.Text = "3"
         Call New Preview().ShowImage(0, True, 0, 0)
-        Assert.Equal(3, Loaded.PreviewNumber)
+        Assert.Equal(3, Loaded.ZoomFactor)
         Main().ZoomBox.Text = "5"
         Call New Preview().ShowImage(0, False, 7, 9)
-        Assert.Equal(3, Loaded.PreviewNumber)
+        Assert.Equal(3, Loaded.ZoomFactor)
         Assert.Equal(7, Loaded.PreviewX)
         Assert.Equal(9, Loaded.PreviewY)
     End Sub
