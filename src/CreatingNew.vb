@@ -1,5 +1,4 @@
 Public Class CreatingNew
-    Dim TXTsize As Integer
     Dim Result As String
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Result = InputBox("Please Enter a Project Name", "Creating new project", "ProjectName", 400, 400)

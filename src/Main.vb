@@ -3,7 +3,6 @@ Public Class Main
     Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vkey As Char) As Integer
 
     Dim Lmouse As Boolean
-    Dim CurrentProj As String
     Private Sub CreateNewToolStripMenuItem_Click(sender As Object, e As EventArgs)
         CreatingNew.Show()
     End Sub
@@ -75,15 +74,11 @@ Public Class Main
     End Sub
 
     Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim MyBitmap As New Bitmap(Me.Width, Me.Height)
-        Dim g As Graphics = Graphics.FromImage(MyBitmap)
         ' The core folder holds imageedit.txt, which the editor buttons write with no folder
         ' check.
         If (System.IO.Directory.Exists(Application.StartupPath & "\core\") = False) Then
             System.IO.Directory.CreateDirectory(Application.StartupPath & "\core\")
         End If
-        g.Dispose()
-        MyBitmap.Dispose()
     End Sub
 
     Private Sub Main_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
@@ -92,8 +87,6 @@ Public Class Main
     End Sub
     Dim PrevX As Integer
     Dim PrevY As Integer
-    Dim Musen As Boolean
-    Dim IsFormBeingDragged As Boolean = False
     Private Sub Panel4_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel4.MouseDown
         PrevX = e.X
         PrevY = e.Y
@@ -141,7 +134,6 @@ Public Class Main
         End If
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             System.IO.File.WriteAllText(Application.StartupPath & "\core\imageedit.txt", OpenFileDialog1.FileName)
-            Dim location As String = System.IO.File.ReadAllText(Application.StartupPath & "\core\imageedit.txt")
         End If
     End Sub
 

@@ -4,11 +4,8 @@ Public Class OpenProj
     ''' removed to show only folder names.
     ''' </summary>
     Private Sub OpenProj_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim dir As String = Application.StartupPath & "\Projects\"  'lol don't ask me why I needed the dir var i completely forget but I probably had a good reason
-        Dim fullPath As String                               'so I wouldn't need to change all the others variables
-        Dim fullPath2 As ArrayList = New ArrayList
-        fullPath2.AddRange(IO.Directory.GetDirectories(Application.StartupPath & "\Projects\"))
-        For Each fullPath In fullPath2
+        Dim fullPath As String
+        For Each fullPath In IO.Directory.GetDirectories(Application.StartupPath & "\Projects\")
             ListBox1.Items.Add(IO.Path.GetFileName(fullPath))
         Next
     End Sub
@@ -25,13 +22,11 @@ Public Class OpenProj
         End If
     End Sub
     Private Sub Import_Click(sender As Object, e As EventArgs) Handles Import.Click
-        Dim topImport As Boolean
         Dim NameofProj As String
         Dim importProj As New NewProj
 
         FileDialog.FileName = ""
         If FileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            topImport = True
             NameofProj = InputBox("What do you want to name your imported project?", "Import", "Imported Project", 200, 200) ' Gets name of import proj from user
             importProj.ImportProj(FileDialog.FileName, NameofProj)
             ListBox1.Items.Clear()

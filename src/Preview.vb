@@ -13,8 +13,7 @@ Public Class Preview
         Main.Panel1.Refresh()
         Loaded.IsPreviewed = False
         Main.ZoomBox.Enabled = False
-        Dim Result As Boolean = True
-        Return Result
+        Return True
     End Function
 
     ''' <summary>
