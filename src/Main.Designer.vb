@@ -23,8 +23,8 @@ Partial Class Main
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim OVS As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Terrain")
-        Dim LOL As New System.Windows.Forms.TreeNode("Blocks", New System.Windows.Forms.TreeNode() {OVS})
+        Dim Terrain As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Terrain")
+        Dim Blocks As New System.Windows.Forms.TreeNode("Blocks", New System.Windows.Forms.TreeNode() {Terrain})
         Dim Butcher As New System.Windows.Forms.TreeNode("Butcher")
         Dim Farmer As New System.Windows.Forms.TreeNode("Farmer")
         Dim Librarian As New System.Windows.Forms.TreeNode("Librarian")
@@ -226,10 +226,10 @@ Partial Class Main
         Me.ToPreview.Enabled = False
         Me.ToPreview.Location = New System.Drawing.Point(12, 99)
         Me.ToPreview.Name = "ToPreview"
-        OVS.Name = "0"
-        OVS.Text = "Terrain"
-        LOL.Name = "101"
-        LOL.Text = "Blocks"
+        Terrain.Name = "0"
+        Terrain.Text = "Terrain"
+        Blocks.Name = "101"
+        Blocks.Text = "Blocks"
         Butcher.Name = "53"
         Butcher.Text = "Butcher"
         Farmer.Name = "54"
@@ -372,7 +372,7 @@ Partial Class Main
         Moon.Text = "Moon"
         MISC.Name = "106"
         MISC.Text = "Misc"
-        Me.ToPreview.Nodes.AddRange(New System.Windows.Forms.TreeNode() {LOL, Mobs, Items, GUIAll, TextureCraft, MISC})
+        Me.ToPreview.Nodes.AddRange(New System.Windows.Forms.TreeNode() {Blocks, Mobs, Items, GUIAll, TextureCraft, MISC})
         Me.ToPreview.Size = New System.Drawing.Size(206, 338)
         Me.ToPreview.TabIndex = 7
         '
